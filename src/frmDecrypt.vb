@@ -21,7 +21,8 @@ Public Class frmDecrypt
         Dim strPlain As String
 
         strCipher = txtCipher.Text
-        strPlain = DemoMain.DecryptWithPassword(txtPassword.Text, txtSalt.Text, CInt(txtCount.Text), strCipher)
+        ' A count that is empty or not a number becomes 0, which the key derivation refuses.
+        strPlain = DemoMain.DecryptWithPassword(txtPassword.Text, txtSalt.Text, If(IsNumeric(txtCount.Text), CInt(txtCount.Text), 0), strCipher)
 
         ' A result equal to the ciphertext input is treated as failure.
         If strPlain = strCipher Then
@@ -45,8 +46,8 @@ Public Class frmDecrypt
         Me.Height = LONGHEIGHT
 
         strPassword = txtPassword.Text
-        ' CInt throws if the count box is empty or not numeric.
-        nCount = CInt(txtCount.Text)
+        ' A count that is empty or not a number becomes 0, which the key derivation refuses.
+        nCount = If(IsNumeric(txtCount.Text), CInt(txtCount.Text), 0)
         strSalt = txtSalt.Text
         strCipher = txtCipher.Text
 

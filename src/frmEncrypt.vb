@@ -18,7 +18,9 @@ Public Class frmEncrypt
         ' A new salt is made on every Encrypt click and also serves as the CBC IV, so the same
         ' inputs give a different ciphertext each time.
         txtSalt.Text = SetNonceHex()
-        txtCipher.Text = EncryptWithPassword(txtPassword.Text, txtSalt.Text, txtCount.Text, txtPlain.Text)
+        ' A count that is empty or not a number becomes 0, which the key derivation refuses, so the
+        ' ciphertext comes out empty.
+        txtCipher.Text = EncryptWithPassword(txtPassword.Text, txtSalt.Text, If(IsNumeric(txtCount.Text), CInt(txtCount.Text), 0), txtPlain.Text)
     End Sub
 
     Private Sub cmdShowDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdShowDetails.Click
@@ -26,8 +28,8 @@ Public Class frmEncrypt
         Dim pw, salthex, plainhex, ciphertext, keyhex, paddedplaintext As String
         Dim count As Integer
         pw = txtPassword.Text            ' get password from screen field
-        ' CInt throws if the count field is not numeric.
-        count = CInt(txtCount.Text)      ' get count (convert from string)
+        ' A count that is empty or not a number becomes 0, which the key derivation refuses.
+        count = If(IsNumeric(txtCount.Text), CInt(txtCount.Text), 0)      ' get count (convert from string)
         salthex = txtSalt.Text           ' get salt from screen field
         plainhex = txtPlain.Text         ' get plaintext from screen field
         txtPasswordClear.Text = pw       ' write it back to screen...

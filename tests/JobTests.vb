@@ -86,6 +86,13 @@ Public Class JobTests
         Assert.Equal(Field(form, "txtCipher"), Field(form, "txtCipherResult"))
         Click(form, "cmdHideDetails")
         Assert.Equal(220, form.Height)
+        ' A count left empty: no key and no ciphertext, from either button.
+        Type(form, "txtCount", "")
+        Click(form, "cmdEncrypt")
+        Assert.Equal("", Field(form, "txtCipher"))
+        Click(form, "cmdShowDetails")
+        Assert.Equal("", Field(form, "txtKeyResult"))
+        Assert.Equal("", Field(form, "txtCipherResult"))
         form.Close()
     End Sub
 
@@ -150,7 +157,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub DecryptionErrors_WrongPasswordAndBrokenBlocks()
+    Public Sub DecryptionErrors_WrongPasswordBrokenBlocksAndCount()
         ' "attack at dawn" under password "correct horse", this salt and count 2048, encrypted outside the project.
         Dim decryption As New frmDecrypt()
         decryption.Show()
@@ -175,6 +182,14 @@ Public Class JobTests
         Click(decryption, "cmdShowDetails")
         Assert.Equal("Decryption error", Field(decryption, "txtStatus"))
         Assert.Equal("", Field(decryption, "txtPlainResult"))
+        ' Whole blocks again, but a count that is not a number.
+        Type(decryption, "txtCipher", "1EB02FA68D470D3193D6619E2886B775")
+        Type(decryption, "txtCount", "abc")
+        Assert.NotNull(Click(decryption, "cmdDecrypt"))
+        Assert.Equal("<Decryption error>", Field(decryption, "txtPlain"))
+        Click(decryption, "cmdShowDetails")
+        Assert.Equal("Decryption error", Field(decryption, "txtStatus"))
+        Assert.Equal("", Field(decryption, "txtKeyResult"))
         decryption.Close()
     End Sub
 
