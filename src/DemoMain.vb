@@ -2,7 +2,7 @@ Module DemoMain
 
 #Region "Methods"
 
-    Public Function SetNonceHex() As String
+    Public Function GenerateNonceHex() As String
         ''Generate 128-bit (16-byte) nonce (number used once)
         Dim strNonceHex As String = CryptoSysAPI.Rng.NonceHex(16)
         Return strNonceHex

@@ -17,7 +17,7 @@ Public Class frmEncrypt
     Private Sub cmdEncrypt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEncrypt.Click
         ' A new salt is made on every Encrypt click and also serves as the CBC IV, so the same
         ' inputs give a different ciphertext each time.
-        txtSalt.Text = SetNonceHex()
+        txtSalt.Text = GenerateNonceHex()
         ' A count that is empty or not a number becomes 0, which the key derivation refuses, so the
         ' ciphertext comes out empty.
         txtCipher.Text = EncryptWithPassword(txtPassword.Text, txtSalt.Text, If(IsNumeric(txtCount.Text), CInt(txtCount.Text), 0), txtPlain.Text)
