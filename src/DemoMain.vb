@@ -4,8 +4,7 @@ Module DemoMain
 
     Public Function GenerateNonceHex() As String
         ''Generate 128-bit (16-byte) nonce (number used once)
-        Dim strNonceHex As String = CryptoSysAPI.Rng.NonceHex(16)
-        Return strNonceHex
+        Return CryptoSysAPI.Rng.NonceHex(16)
     End Function
     ''' <summary>
     ''' Decryption needs the same password, salt hex and count.
@@ -20,9 +19,8 @@ Module DemoMain
         ' Padding always adds 1 to 16 bytes, so the hex fills whole 16-byte blocks and the Unpad
         ' in DecryptWithPassword can strip it.
         strPlainHex = CryptoSysAPI.Aes128.Pad(strPlainHex)
-        Dim strCipherHex As String = CryptoSysAPI.Aes128.Encrypt(strPlainHex, strKeyHex, CryptoSysAPI.Mode.CBC, strSaltHex)
         'Return hex ciphertext
-        Return strCipherHex
+        Return CryptoSysAPI.Aes128.Encrypt(strPlainHex, strKeyHex, CryptoSysAPI.Mode.CBC, strSaltHex)
     End Function
     Public Function DecryptWithPassword(ByVal strPassword As String, _
             ByVal strSaltHex As String, ByVal nCount As Integer, _
@@ -41,8 +39,7 @@ Module DemoMain
         If (strPlainHexUnpad.Length = strPlainHex.Length) Then
             Return strCipherHex              'padding missing or wrong
         End If
-        Dim strPlain As String = CryptoSysAPI.Cnv.StringFromHex(strPlainHexUnpad)
-        Return strPlain
+        Return CryptoSysAPI.Cnv.StringFromHex(strPlainHexUnpad)
     End Function
 
 #End Region
