@@ -1,6 +1,6 @@
-' One short test for each job of the program, through its forms as the program joins them, then the
+' One short test for each thing the program does, through its forms as the program joins them, then the
 ' error paths that decryption rests on. The controls are found by name, as a user finds them by label.
-Public Class JobTests
+Public Class FormTests
 
     Private Shared Function Field(ByVal form As Form, ByVal name As String) As String
         Return form.Controls(name).Text
